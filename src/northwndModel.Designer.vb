@@ -10,6 +10,9 @@ Imports System.Xml.Serialization
 Imports System.Runtime.Serialization
 
 <Assembly: EdmSchemaAttribute()> 
+<Assembly: EdmRelationshipAttribute("northwndModel", "FK_Orders_Customers", "Customers", Global.System.Data.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(Customer), "Orders", Global.System.Data.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Order), True)>
+<Assembly: EdmRelationshipAttribute("northwndModel", "FK_Order_Details_Orders", "Orders", Global.System.Data.Metadata.Edm.RelationshipMultiplicity.One, GetType(Order), "Order_Details", Global.System.Data.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Order_Detail), True)>
+<Assembly: EdmRelationshipAttribute("northwndModel", "FK_Order_Details_Products", "Products", Global.System.Data.Metadata.Edm.RelationshipMultiplicity.One, GetType(Product), "Order_Details", Global.System.Data.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Order_Detail), True)>
 
 #Region "Contexts"
 
