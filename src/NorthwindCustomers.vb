@@ -6,12 +6,13 @@ Imports System.ServiceModel.Activation
 Public Class NorthwindCustomers
     <OperationContract()> _
     Public Sub UpdateCustomer(ByVal d As CustomerDTO())
-        Dim nw As New northwndEntities
-        For Each c In d
-            UpdateACustomer(nw, c)
-        Next
-        ' Saved once after the loop, so if any lookup throws, none of the batch is written.
-        nw.SaveChanges()
+        Using nw As New northwndEntities
+            For Each c In d
+                UpdateACustomer(nw, c)
+            Next
+            ' Saved once after the loop, so if any lookup throws, none of the batch is written.
+            nw.SaveChanges()
+        End Using
     End Sub
 
     Private Sub UpdateACustomer(ByVal nw As northwndEntities, ByVal cDTO As CustomerDTO)
@@ -27,9 +28,10 @@ Public Class NorthwindCustomers
 
     <OperationContract()> _
     Public Function GetCustomers() As List(Of CustomerDTO)
-        Dim nw As New northwndEntities
-        Dim c = From cust In nw.Customers
-                Select New CustomerDTO With {.ContactName = cust.ContactName, .CustomerId = cust.CustomerID}
-        Return c.ToList
+        Using nw As New northwndEntities
+            Dim c = From cust In nw.Customers
+                    Select New CustomerDTO With {.ContactName = cust.ContactName, .CustomerId = cust.CustomerID}
+            Return c.ToList
+        End Using
     End Function
 End Class

@@ -267,7 +267,7 @@ Public Class Order
         End Get
         Set
             Me.ReportPropertyChanging("Timestamp")
-            Me._Timestamp = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._Timestamp = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
             Me.ReportPropertyChanged("Timestamp")
         End Set
     End Property
@@ -454,7 +454,7 @@ Public Class Order_Detail
         End Get
         Set
             Me.ReportPropertyChanging("Timestamp")
-            Me._Timestamp = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true)
+            Me._Timestamp = Global.System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, false)
             Me.ReportPropertyChanged("Timestamp")
         End Set
     End Property

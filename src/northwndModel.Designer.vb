@@ -367,7 +367,7 @@ Public Class Customer
         End Get
         Set(ByVal value As Byte())
             Me.ReportPropertyChanging("Timestamp")
-            Me._Timestamp = StructuralObject.SetValidValue(value, true)
+            Me._Timestamp = StructuralObject.SetValidValue(value, false)
             Me.ReportPropertyChanged("Timestamp")
         End Set
     End Property
