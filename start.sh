@@ -17,7 +17,7 @@ if [ -z "$(as_postgres "SELECT 1 FROM pg_database WHERE datname = 'northwnd'")" 
 fi
 
 if ! listening 9000; then
-    (cd "$root/src" && nohup fastcgi-mono-server4 /applications=/:"$root/src" /socket=tcp:127.0.0.1:9000 >/tmp/extjs-fastcgi.log 2>&1 &)
+    (cd "$root/src" && exec nohup fastcgi-mono-server4 /applications=/:"$root/src" /socket=tcp:127.0.0.1:9000 >/tmp/extjs-fastcgi.log 2>&1 &)
 fi
 if ! listening 8080; then
     cat >/tmp/extjs-nginx.conf <<CONF
